@@ -40,6 +40,10 @@ Public Class Position_Selector
     End Sub
 
     Private Sub PictureBox5_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox5.Click
+        If Not Integer.TryParse(boxx.Text, x_axis) Or Not Integer.TryParse(boxy.Text, y_axis) Then
+            MessageBox.Show("Click on the image, or write the position as whole numbers.")
+            Exit Sub
+        End If
         Other_Tweaks.Show()
         Me.Hide()
     End Sub
