@@ -119,6 +119,18 @@ Public Class StepsTests
     End Sub
 
     <Fact>
+    Public Sub BackGoesToTheStepBefore()
+        FillStepOne("Welcome", "Hello world", "0.5", "1.2", False, "0xFF0000FF")
+        TypePosition("320", "30")
+        Raise(Forms.Other_Tweaks.Button2)
+        Assert.True(Forms.Position_Selector.Visible)
+        Assert.False(Forms.Other_Tweaks.Visible)
+        Raise(Forms.Position_Selector.PictureBox6)
+        Assert.True(Forms.Form2.Visible)
+        Assert.False(Forms.Position_Selector.Visible)
+    End Sub
+
+    <Fact>
     Public Sub ResetPutsTheDefaultImageBack()
         Dim selector = Forms.Position_Selector
         selector.Show()
