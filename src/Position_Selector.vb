@@ -62,12 +62,20 @@ Public Class Position_Selector
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             filePath = OpenFileDialog1.FileName
-            PictureBox1.Image = Image.FromFile(filePath)
+            Dim previous As Image = PictureBox1.Image
+            Try
+                PictureBox1.Image = Image.FromFile(filePath)
+            Catch ex As OutOfMemoryException
+                MessageBox.Show("This file is not an image that can be opened.")
+                Exit Sub
+            End Try
+            previous.Dispose()
             reset.Show()
         End If
     End Sub
 
     Private Sub reset_Click(sender As System.Object, e As System.EventArgs) Handles reset.Click
+        PictureBox1.Image.Dispose()
         PictureBox1.Image = My.Resources.Default_Image
         reset.Hide()
     End Sub

@@ -12,12 +12,14 @@ Public Class StepsTests
         control.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {If(args, EventArgs.Empty)})
     End Sub
 
-    ' Runs the action and answers the message box that it shows; says whether one was shown.
+    ' Runs the action, accepts a file dialog's given name and answers the message box that the action
+    ' shows; says whether one was shown.
     Private Shared Function ShowsMessage(action As Action) As Boolean
         Dim seen = False
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
                                        For Each f As Form In Application.OpenForms
+                                           If f.Modal AndAlso f.GetType().Name = "DialogForm" Then f.AcceptButton.PerformClick() : Exit For
                                            If f.Modal Then seen = True : f.Close() : Exit For
                                        Next
                                    End Sub
@@ -131,11 +133,22 @@ Public Class StepsTests
     End Sub
 
     <Fact>
-    Public Sub ResetPutsTheDefaultImageBack()
+    Public Sub ACustomImageMustBeAnImageAndResetPutsTheDefaultBack()
         Dim selector = Forms.Position_Selector
         selector.Show()
-        selector.PictureBox1.Image = New Bitmap(10, 10)
-        selector.reset.Show()
+        ' A folder of its own: the file dialog, asked to open in a full folder such as /tmp, hangs.
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        selector.OpenFileDialog1.FileName = IO.Path.Combine(folder, "not-an-image.png")
+        IO.File.WriteAllText(selector.OpenFileDialog1.FileName, "not an image")
+        Assert.True(ShowsMessage(Sub() Raise(selector.customimage)))
+        Assert.Equal(New Size(640, 480), selector.PictureBox1.Image.Size)
+        Assert.False(selector.reset.Visible)
+
+        selector.OpenFileDialog1.FileName = IO.Path.Combine(folder, "image.png")
+        Call New Bitmap(10, 10).Save(selector.OpenFileDialog1.FileName, Imaging.ImageFormat.Png)
+        Assert.False(ShowsMessage(Sub() Raise(selector.customimage)))
+        Assert.Equal(New Size(10, 10), selector.PictureBox1.Image.Size)
+        Assert.True(selector.reset.Visible)
         Raise(selector.reset)
         Assert.Equal(New Size(640, 480), selector.PictureBox1.Image.Size)
         Assert.False(selector.reset.Visible)
@@ -166,6 +179,8 @@ Public Class StepsTests
     Public Sub NewClearsStepOneAndASecondTextdrawGetsItsOwnCode()
         GenerateWelcome()
         Raise(Forms.Final_Code.PictureBox2)
+        Assert.Equal(Code("textdraw_name", "x_axis|y_axis|textdraw_string|textdraw_font|size_X|size_Y|font_color|outline|shadow|proportional", Markers),
+                     Forms.Final_Code.RichTextBox1.Text)
         Assert.True(Forms.Form2.Visible)
         Assert.Equal({"", "", "", "", ""}, {Forms.Form2.TextBox1.Text, Forms.Form2.TextBox2.Text, Forms.Form2.TextBox3.Text,
                                             Forms.Form2.TextBox6.Text, Forms.Form2.Label6.Text})
