@@ -20,7 +20,6 @@ Public Class Form2
         PickColor(ColorDialog1, PictureBox3, Label6)
     End Sub
 
-    ' Final_Code swaps these values back with String.Replace, which throws on an empty value.
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If TextBox1.Text = "" Or TextBox2.Text = "" Or Label6.Text = "" Or Not Single.TryParse(TextBox3.Text, size_X) Or Not Single.TryParse(TextBox6.Text, size_Y) Then
             MessageBox.Show("Fill in the name and the text, the letter size as numbers, and pick a font color.")
